@@ -226,7 +226,7 @@ Public Class Form1
     Private Sub Gnrt_rndmTxts(ByVal lang As Language, ByRef txts As String())
         If lang = Language.Japanese Then
             txts = texts_JPN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
-        ElseIf selectedLanguage = Language.English Then
+        ElseIf lang = Language.English Then
             txts = texts_ENG.OrderBy(Function(a) Guid.NewGuid()).ToArray()
         Else
             txts = texts_CN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
