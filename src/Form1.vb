@@ -129,7 +129,7 @@ Public Class Form1
 
         ' デフォルト言語は日本語; 初期化時にテキストをランダムに設定
         Dim randomizedTexts As String() = {}
-        Gnrt_rndmTxts(selectedLanguage, randomizedTexts)
+        GenerateRandomTexts(selectedLanguage, randomizedTexts)
 
         ' Each list has 31 names, so the first 25 shuffled names fill the grid and 6 are left off
         ' that card.
@@ -154,7 +154,7 @@ Public Class Form1
 
         ' 選択された言語に応じてテキストをランダムに設定
         Dim randomizedTexts As String() = {}
-        Gnrt_rndmTxts(selectedLanguage, randomizedTexts)
+        GenerateRandomTexts(selectedLanguage, randomizedTexts)
 
         For i As Integer = 0 To Math.Min(buttonsArray.Length - 1, randomizedTexts.Length - 1)
             buttonsArray(i).Text = randomizedTexts(i)
@@ -223,13 +223,13 @@ Public Class Form1
     ''' Sorting on a fresh Guid per element gives a random order. ToArray builds a new array, so the
     ''' source lists keep their order, and the caller's array is replaced.
     ''' </summary>
-    Private Sub Gnrt_rndmTxts(ByVal lang As Language, ByRef txts As String())
+    Private Sub GenerateRandomTexts(ByVal lang As Language, ByRef texts As String())
         If lang = Language.Japanese Then
-            txts = texts_JPN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
+            texts = texts_JPN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
         ElseIf lang = Language.English Then
-            txts = texts_ENG.OrderBy(Function(a) Guid.NewGuid()).ToArray()
+            texts = texts_ENG.OrderBy(Function(a) Guid.NewGuid()).ToArray()
         Else
-            txts = texts_CN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
+            texts = texts_CN.OrderBy(Function(a) Guid.NewGuid()).ToArray()
         End If
     End Sub
 
