@@ -208,7 +208,7 @@ Public Class Form1
     ''' three, so the order of the two calls does not matter. A new language shows only after Create
     ''' Bingo.
     ''' </summary>
-    Private Sub Rdbtn_JPN_CheckedChanged(sender As Object, e As EventArgs) Handles Rdbtn_JPN.CheckedChanged, Rdbtn_ENG.CheckedChanged, Rdbtn_CN.CheckedChanged
+    Private Sub Rdbtn_Lang_CheckedChanged(sender As Object, e As EventArgs) Handles Rdbtn_JPN.CheckedChanged, Rdbtn_ENG.CheckedChanged, Rdbtn_CN.CheckedChanged
         ' Checkされたボタンに応じて言語を変更
         If Rdbtn_JPN.Checked Then
             selectedLanguage = Language.Japanese
